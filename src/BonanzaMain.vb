@@ -44,7 +44,7 @@ Public Class BonanzaMain
     
 
     Private Sub BuckToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        InboxDollars.Show()
+        Tiki.Show()
     End Sub
 
     Private Sub SurfMoneyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SurfMoneyToolStripMenuItem.Click
