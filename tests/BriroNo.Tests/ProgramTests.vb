@@ -35,7 +35,7 @@ Public Class ProgramTests
         Dim main = Assert.IsType(Of BriroNo.BonanzaMain)(forms(1))
         Assert.Contains("money", main.Label2.Text)
         Assert.All({main.PictureBox1, main.PictureBox2, main.PictureBox3}, Sub(p) Assert.NotNull(p.Image))
-        Assert.NotNull(main.Icon)
+        Assert.NotSame(New Form().Icon, main.Icon)
     End Sub
 
     <Fact>
