@@ -1,9 +1,3 @@
-Imports System.IO
-Imports System.Linq
-Imports System.Reflection
-Imports System.Windows.Forms
-Imports Xunit
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class ProgramTests
