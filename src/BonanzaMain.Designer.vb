@@ -29,7 +29,7 @@ Partial Class BonanzaMain
         Me.DailyIncomeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CashCrateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.TreasureTrooperToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.EasyMoneyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.InboxDollarsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SurveyMonsterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SendmeearningsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -85,7 +85,7 @@ Partial Class BonanzaMain
         'MenuStrip1
         '
         Me.MenuStrip1.BackColor = System.Drawing.SystemColors.ScrollBar
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DailyIncomeToolStripMenuItem, Me.AboutToolStripMenuItem, Me.SurfingToolStripMenuItem, Me.FreebiesToolStripMenuItem, Me.HelpToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DailyIncomeToolStripMenuItem, Me.EasyMoneyToolStripMenuItem, Me.SurfingToolStripMenuItem, Me.FreebiesToolStripMenuItem, Me.HelpToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(502, 24)
@@ -112,13 +112,13 @@ Partial Class BonanzaMain
         Me.TreasureTrooperToolStripMenuItem.Size = New System.Drawing.Size(167, 22)
         Me.TreasureTrooperToolStripMenuItem.Text = "&Daily Treasure"
         '
-        'AboutToolStripMenuItem
+        'EasyMoneyToolStripMenuItem
         '
-        Me.AboutToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InboxDollarsToolStripMenuItem, Me.SurveyMonsterToolStripMenuItem, Me.SendmeearningsToolStripMenuItem})
-        Me.AboutToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AboutToolStripMenuItem.Name = "AboutToolStripMenuItem"
-        Me.AboutToolStripMenuItem.Size = New System.Drawing.Size(89, 20)
-        Me.AboutToolStripMenuItem.Text = "&Easy Money "
+        Me.EasyMoneyToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InboxDollarsToolStripMenuItem, Me.SurveyMonsterToolStripMenuItem, Me.SendmeearningsToolStripMenuItem})
+        Me.EasyMoneyToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.EasyMoneyToolStripMenuItem.Name = "EasyMoneyToolStripMenuItem"
+        Me.EasyMoneyToolStripMenuItem.Size = New System.Drawing.Size(89, 20)
+        Me.EasyMoneyToolStripMenuItem.Text = "&Easy Money "
         '
         'InboxDollarsToolStripMenuItem
         '
@@ -300,7 +300,7 @@ Partial Class BonanzaMain
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents SurfingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EasyMoneyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SurfMoneyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Ldates As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents Ltimes As System.Windows.Forms.ToolStripStatusLabel

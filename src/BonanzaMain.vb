@@ -37,7 +37,7 @@ Public Class BonanzaMain
 
     End Sub
 
-    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+    Private Sub EasyMoneyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EasyMoneyToolStripMenuItem.Click
 
     End Sub
 
