@@ -24,7 +24,7 @@ Partial Class SurveyM
         Me.Label1A = New System.Windows.Forms.Label
         Me.Button3 = New System.Windows.Forms.Button
         Me.Button1 = New System.Windows.Forms.Button
-        Me.Algoco = New System.Windows.Forms.LinkLabel
+        Me.LinkLabel1 = New System.Windows.Forms.LinkLabel
         Me.SuspendLayout()
         '
         'Label1
@@ -69,18 +69,18 @@ Partial Class SurveyM
         Me.Button1.Text = "&Get going!"
         Me.Button1.UseVisualStyleBackColor = True
         '
-        'Algoco
+        'LinkLabel1
         '
-        Me.Algoco.AutoSize = True
-        Me.Algoco.Font = New System.Drawing.Font("Verdana", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Algoco.LinkBehavior = System.Windows.Forms.LinkBehavior.NeverUnderline
-        Me.Algoco.LinkColor = System.Drawing.Color.Goldenrod
-        Me.Algoco.Location = New System.Drawing.Point(7, 6)
-        Me.Algoco.Name = "Algoco"
-        Me.Algoco.Size = New System.Drawing.Size(261, 38)
-        Me.Algoco.TabIndex = 29
-        Me.Algoco.TabStop = True
-        Me.Algoco.Text = "Money Monster"
+        Me.LinkLabel1.AutoSize = True
+        Me.LinkLabel1.Font = New System.Drawing.Font("Verdana", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LinkLabel1.LinkBehavior = System.Windows.Forms.LinkBehavior.NeverUnderline
+        Me.LinkLabel1.LinkColor = System.Drawing.Color.Goldenrod
+        Me.LinkLabel1.Location = New System.Drawing.Point(7, 6)
+        Me.LinkLabel1.Name = "LinkLabel1"
+        Me.LinkLabel1.Size = New System.Drawing.Size(261, 38)
+        Me.LinkLabel1.TabIndex = 29
+        Me.LinkLabel1.TabStop = True
+        Me.LinkLabel1.Text = "Money Monster"
         '
         'SurveyM
         '
@@ -93,7 +93,7 @@ Partial Class SurveyM
         Me.Controls.Add(Me.Label1A)
         Me.Controls.Add(Me.Button3)
         Me.Controls.Add(Me.Button1)
-        Me.Controls.Add(Me.Algoco)
+        Me.Controls.Add(Me.LinkLabel1)
         Me.Name = "SurveyM"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Money Monster"
@@ -105,5 +105,5 @@ Partial Class SurveyM
     Friend WithEvents Label1A As System.Windows.Forms.Label
     Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Algoco As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
 End Class

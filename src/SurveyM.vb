@@ -16,7 +16,7 @@ End Sub
     ''' <summary>
     ''' Must open the same address as Button1_Click; change both together.
     ''' </summary>
-    Private Sub Algoco_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Algoco.LinkClicked
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         System.Diagnostics.Process.Start("http://www.shareasale.com/r.cfm?B=76139&U=AFFILIATE_ID&M=MERCHANT_ID")
     End Sub
 End Class

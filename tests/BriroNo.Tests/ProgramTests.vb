@@ -68,7 +68,7 @@ Public Class ProgramTests
     <InlineData("Algocod", "Button1", "www.agloco.com/r/REF00000")>
     <InlineData("Algocod", "Algoco", "www.agloco.com/r/REF00000")>
     <InlineData("SurveyM", "Button1", "http://www.shareasale.com/r.cfm?B=76139&U=AFFILIATE_ID&M=MERCHANT_ID")>
-    <InlineData("SurveyM", "Algoco", "http://www.shareasale.com/r.cfm?B=76139&U=AFFILIATE_ID&M=MERCHANT_ID")>
+    <InlineData("SurveyM", "LinkLabel1", "http://www.shareasale.com/r.cfm?B=76139&U=AFFILIATE_ID&M=MERCHANT_ID")>
     <InlineData("CashC", "Button1", "http://www.cratesofcash.example")>
     <InlineData("CashC", "LinkLabel1", "http://www.cratesofcash.example")>
     <InlineData("DailyTr", "Button1", "http://www.dailytreasure.example")>
